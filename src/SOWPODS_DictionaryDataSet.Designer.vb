@@ -664,3 +664,17 @@ Public Class SOWPODS_DictionaryDataSet
         End Property
     End Class
 End Class
+
+Namespace SOWPODS_DictionaryDataSetTableAdapters
+    
+    '''<summary>
+    '''The table adapter of the SOWPODS2 table.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class SOWPODS2TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill() As Boolean
+    End Class
+End Namespace
