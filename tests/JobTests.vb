@@ -38,6 +38,7 @@ Public Class JobTests
                 Assert.Equal({"QI-11"}, Screen.Search(" qi "))
                 Assert.Equal("QI", Main.KTxt_SearchFor.Text)
                 Assert.Equal("1 word(s) found!", Main.KLabel_FeedBack.Text)
+                Assert.True(Main.KLabel_FeedBack.Width >= Main.KLabel_FeedBack.PreferredWidth, "The count is cut off.")
                 Assert.Equal({"CAT-5", "CUT-5"}, Screen.Search("C?T"))
                 Assert.Equal({"CART-6", "CAT-5", "CUT-5"}, Screen.Search("C*T"))
                 Assert.Empty(Screen.Search("XYZ"))
