@@ -220,7 +220,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub LinkHandsTheAddressToTheSystem()
+    Public Sub LinkShowsTheFailureAndClosesTheDatabase()
         Desktop.Run(
             Sub(Screen)
                 Screen.Search("QI")
