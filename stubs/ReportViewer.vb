@@ -35,9 +35,9 @@ Namespace Global.Microsoft.Reporting.WinForms
             Return Report
         End Function
 
-        Friend Function DeclaredParameters() As List(Of String)
+        Friend Shared Function DeclaredParameters(ByVal report As XmlDocument) As List(Of String)
             Dim Names As New List(Of String)
-            For Each Parameter As XmlElement In Definition().GetElementsByTagName("ReportParameter")
+            For Each Parameter As XmlElement In report.GetElementsByTagName("ReportParameter")
                 Names.Add(Parameter.GetAttribute("Name"))
             Next
             Return Names
@@ -45,7 +45,7 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         ''' <summary>Refuses a parameter that the report does not declare.</summary>
         Public Sub SetParameters(ByVal parameters As IEnumerable(Of ReportParameter))
-            Dim Declared As List(Of String) = DeclaredParameters()
+            Dim Declared As List(Of String) = DeclaredParameters(Definition())
             For Each Parameter As ReportParameter In parameters
                 If Not Declared.Contains(Parameter.Name) Then
                     Throw New ArgumentException("The report parameter '" & Parameter.Name & "' is not declared in the report.")
@@ -71,7 +71,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Sub RefreshReport()
             Dim Report As XmlDocument = LocalReport.Definition()
             Dim Lines As New List(Of String)
-            For Each Name As String In LocalReport.DeclaredParameters()
+            For Each Name As String In LocalReport.DeclaredParameters(Report)
                 If LocalReport.ParameterValues.ContainsKey(Name) Then Lines.Add(LocalReport.ParameterValues(Name))
             Next
             ParametersShown.Text = String.Join(Environment.NewLine, Lines)
