@@ -176,11 +176,13 @@ Public Class FrmStartup
                         ' words the read fails at row 2, column 2, giving 2*5+2 = 12. No result
                         ' gives 0 and leaves one empty row.
                         KLabel_FeedBack.Text = (RowIndex * 5 + j) & " word(s) found!"
+                        rdr.Close()
                         Exit Sub
                      End If
                   Next
                Loop While rdr.HasRows
             Catch ex As Exception
+               rdr.Close()
                MsgBox(ex.Message)
                Exit Sub
             End Try
@@ -361,11 +363,13 @@ Public Class FrmStartup
                      ProgressBar.Visible = False
                      KLabel_FeedBack.Text = (RowIndex * 5 + i) & " word(s) found!"
                      Cursor.Current = Cursors.Default
+                     rdr3.Close()
                      Exit Sub
                   End If
                Next
             Loop While rdr3.HasRows
          Catch ex As Exception
+            rdr3.Close()
             MsgBox(ex.Message)
             Cursor.Current = Cursors.Default
             ProgressBar.Visible = False
