@@ -2,8 +2,8 @@ Imports Xunit
 Imports Microsoft.Reporting.WinForms
 Imports System.Reflection
 
-''' <summary>One test a job of the program, each through the main window as the program joins it.</summary>
-Public Class JobTests
+''' <summary>Tests of the program's features, each through the main window as the program starts it.</summary>
+Public Class ProgramTests
     Private Const LengthMessage As String = "Scrabble Word must contain at least 1 letter and not more than 15 letters!"
     Private Const AnagramMessage As String = "Search string for Anagram must not contain non-alphabetic characters!"
 
